@@ -1,0 +1,3 @@
+Public Class NoteExists
+
+End Class
