@@ -4,4 +4,4 @@ set -e
 cd "$(dirname "$0")"
 dotnet build tests/OhMemo.Tests.vbproj -nologo -v q -o build/tests
 runner=${NUGET_PACKAGES:-$HOME/.nuget/packages}/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe
-HOME=$(mktemp -d) MONO_IOMAP=all xvfb-run -a mono "$runner" build/tests/OhMemo.Tests.dll -parallel none -noshadow
+HOME=$(mktemp -d) MONO_IOMAP=all xvfb-run -a mono "$runner" build/tests/OhMemo.Tests.dll -parallel none -noshadow -noappdomain

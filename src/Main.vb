@@ -36,7 +36,12 @@ Public Class Main
             On Error Resume Next
             ListNotes.Items.Clear()
             Dim s As FileStream = New FileStream(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\OhMemo\Data\CommonList.mem", FileMode.Open)
-            ListNotes.Items.AddRange(BinFormatter.Deserialize(s).ToArray(GetType(ListViewItem)))
+            Dim items As ListViewItem() = BinFormatter.Deserialize(s).ToArray(GetType(ListViewItem))
+            ' Each item comes back with its own copy of its group: point it at ListNotes' group of that name.
+            For Each item As ListViewItem In items
+                item.Group = ListNotes.Groups(item.Group.Name)
+            Next
+            ListNotes.Items.AddRange(items)
 
             s.Close()
 
@@ -486,7 +491,7 @@ Public Class Main
     Private Sub RichTextBox1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RichTextBox1.TextChanged
         On Error Resume Next
         Call TextFocusLose()
-        RichTextBox1.SaveFile(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\OhMemo\Data\" & ListNotes.SelectedItems.Item(0).Text & "\" & ListNotes.SelectedItems.Item(0).Text & ".memo")
+        RichTextBox1.SaveFile(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\OhMemo\Data\" & ListNotes.SelectedItems.Item(0).Text & "\" & ListNotes.SelectedItems.Item(0).Text & ".memo", RichTextBoxStreamType.RichText)
     End Sub
 
 #End Region

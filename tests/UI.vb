@@ -67,6 +67,8 @@ Public Module UI
         End With
         OhMemo.My.Settings.Reload()
         Dim main = OhMemo.My.MyProject.Forms.Main
+        ' Mono's finalizer of a ToolStripTextBox lays out its disposed strip, and throws at exit.
+        GC.SuppressFinalize(main.tNoteTitle)
         main.Show()
         Pump()
         Return main
