@@ -168,6 +168,8 @@ Public Class Main
     Private Sub Form1_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         SetWindowTheme(ListNotes.Handle, "explorer", Nothing)
         SetWindowTheme(Basics.HelpItems.Handle, "explorer", Nothing)
+        ' Mono does not pass a click in the box on to tNoteTitle.Click.
+        AddHandler tNoteTitle.TextBox.Click, AddressOf tNoteTitle_Click
 
         LoadNotes()
 
@@ -376,6 +378,7 @@ Public Class Main
 
         If ListNotes.SelectedItems.Item(0).Text = "" Then
             Me.MaximumSize = New Size(251, 802)
+            Me.Width = 251 ' Mono leaves the form wider than its new MaximumSize
         Else
 
             If System.IO.File.Exists(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\OhMemo\Data\" & ListNotes.SelectedItems.Item(0).Text & "\" & ListNotes.SelectedItems.Item(0).Text & ".memo") = True Then
