@@ -112,6 +112,15 @@ Public Module UI
         Pump()
     End Sub
 
+    ''' <summary>Types text into control, a WM_CHAR message a character, as the keyboard does.</summary>
+    Public Sub Type(ByVal control As Control, ByVal text As String)
+        Dim wndProc = GetType(Control).GetMethod("WndProc", BindingFlags.Instance Or BindingFlags.NonPublic)
+        For Each c In text
+            wndProc.Invoke(control, {Message.Create(control.Handle, &H102, New IntPtr(AscW(c)), IntPtr.Zero)})
+        Next
+        Pump()
+    End Sub
+
     ''' <summary>Types a title in "Type a note" and presses Enter.</summary>
     Public Sub CreateNote(ByVal main As OhMemo.Main, ByVal title As String)
         main.tNoteTitle.Text = title
