@@ -409,6 +409,9 @@ Public Class Main
 
                 Else
 
+                    ' A note without attachments starts with none.
+                    AttachedFiles.Items.Clear()
+                    ContextMenuStrip7.Items.Clear()
                     If System.IO.Directory.Exists(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\OhMemo\Data") Then
                         Dim s As FileStream = New FileStream(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\OhMemo\Data\" & ListNotes.SelectedItems.Item(0).Text & "\" & ListNotes.SelectedItems.Item(0).Text & ".att", FileMode.Create)
                         BinFormatter.Serialize(s, New ArrayList(AttachedFiles.Items))

@@ -10,6 +10,7 @@ Public Module UI
     Private ReadOnly UiThread As Thread = StartUiThread()
     Private WithEvents DialogTimer As Windows.Forms.Timer
     Private AnswerWith As DialogResult
+    Private AnswerAction As Action(Of Form)
 
     ''' <summary>Captions of the modal dialogs answered since the last StartMain or Answer.</summary>
     Public ReadOnly Answered As New List(Of String)
@@ -74,10 +75,11 @@ Public Module UI
         Return main
     End Function
 
-    ''' <summary>From now on, each modal dialog that opens is answered with result.</summary>
-    Public Sub Answer(ByVal result As DialogResult)
+    ''' <summary>From now on, each modal dialog that opens is answered with result, after act if given.</summary>
+    Public Sub Answer(ByVal result As DialogResult, Optional ByVal act As Action(Of Form) = Nothing)
         Answered.Clear()
         AnswerWith = result
+        AnswerAction = act
         If DialogTimer Is Nothing Then
             DialogTimer = New Windows.Forms.Timer With {.Interval = 100}
             DialogTimer.Start()
@@ -88,7 +90,8 @@ Public Module UI
         For Each form As Form In Application.OpenForms
             If form.Modal Then
                 Answered.Add(form.Text)
-                form.DialogResult = AnswerWith
+                If AnswerAction IsNot Nothing Then AnswerAction(form)
+                If Not form.IsDisposed Then form.DialogResult = AnswerWith
                 Exit For
             End If
         Next
