@@ -9,4 +9,4 @@ port=${UPDATE_SERVER_PORT:-8765}
 mono build/update-server/UpdateServer.exe "$port" &
 server=$!
 trap 'kill $server' EXIT
-http_proxy=http://127.0.0.1:$port MONO_IOMAP=all mono build/ohmemo/OhMemo.exe
+FONTCONFIG_FILE=$PWD/stubs/fonts.conf http_proxy=http://127.0.0.1:$port MONO_IOMAP=all mono build/ohmemo/OhMemo.exe
