@@ -9,9 +9,9 @@ Imports System.Text
 
 Public Module UpdateServer
 
-    ' Usage: UpdateServer.exe <port>
+    ' Usage: UpdateServer.exe <port> [<folder>, by default its own]
     Public Sub Main(ByVal args As String())
-        Start(Integer.Parse(args(0)), AppDomain.CurrentDomain.BaseDirectory).Join()
+        Start(Integer.Parse(args(0)), If(args.Length > 1, args(1), AppDomain.CurrentDomain.BaseDirectory)).Join()
     End Sub
 
     ''' <summary>Serves the files of folder on 127.0.0.1:port until listener stops.</summary>
