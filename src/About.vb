@@ -4,7 +4,7 @@ Public Class About
     ' dialog is ever shown.
     Public Sub New()
         InitializeComponent()
-        Ver.Text = My.Application.Info.Version.ToString
+        Ver.Text = GetType(About).Assembly.GetName().Version.ToString
     End Sub
 
 End Class
