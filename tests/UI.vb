@@ -1,8 +1,5 @@
 ' Test helpers: one UI thread for every test, as the program has one; starting the main window
 ' as the program does; answering the dialogs and message boxes that a job opens.
-Imports System.Collections.Concurrent
-Imports System.Reflection
-Imports System.Threading
 
 Public Module UI
 

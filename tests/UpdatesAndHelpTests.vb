@@ -1,5 +1,3 @@
-Imports System.Net.Sockets
-
 Public Class UpdatesAndHelpTests
 
     ' The update server stand-in on 127.0.0.1, reached as the HTTP proxy, as start.sh does.

@@ -2,10 +2,6 @@
 ' It listens on 127.0.0.1 and answers each GET with the file of the same name in its folder
 ' (ohmemo-updates.xml, the update list), read afresh each time; anything else gets 404.
 ' OhMemo reaches it as its HTTP proxy: http_proxy=http://127.0.0.1:<port>.
-Imports System.IO
-Imports System.Net
-Imports System.Net.Sockets
-Imports System.Text
 
 Public Module UpdateServer
 
