@@ -522,30 +522,37 @@ Public Class Main
 
     Private Sub Heading1ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Heading1ToolStripMenuItem.Click
         RichTextBox1.SelectionFont = New Font(RichTextBox1.SelectionFont.Name, 24, Font.Style)
+        Call RichTextBox1_TextChanged(sender, e)
     End Sub
 
     Private Sub ToolStripMenuItem11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem11.Click
         RichTextBox1.SelectionFont = New Font(RichTextBox1.SelectionFont.Name, 20, Font.Style)
+        Call RichTextBox1_TextChanged(sender, e)
     End Sub
 
     Private Sub Heading2ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Heading2ToolStripMenuItem.Click
         RichTextBox1.SelectionFont = New Font(RichTextBox1.SelectionFont.Name, 16, Font.Style)
+        Call RichTextBox1_TextChanged(sender, e)
     End Sub
 
     Private Sub BoldToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BoldToolStripMenuItem.Click
         RichTextBox1.SelectionFont = New Font(RichTextBox1.SelectionFont.Name, RichTextBox1.SelectionFont.Size, FontStyle.Bold)
+        Call RichTextBox1_TextChanged(sender, e)
     End Sub
 
     Private Sub ItalicToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ItalicToolStripMenuItem.Click
         RichTextBox1.SelectionFont = New Font(RichTextBox1.SelectionFont.Name, RichTextBox1.SelectionFont.Size, FontStyle.Italic)
+        Call RichTextBox1_TextChanged(sender, e)
     End Sub
 
     Private Sub UnderlineToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UnderlineToolStripMenuItem.Click
         RichTextBox1.SelectionFont = New Font(RichTextBox1.SelectionFont.Name, RichTextBox1.SelectionFont.Size, FontStyle.Underline)
+        Call RichTextBox1_TextChanged(sender, e)
     End Sub
 
     Private Sub StrikeoutToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StrikeoutToolStripMenuItem.Click
         RichTextBox1.SelectionFont = New Font(RichTextBox1.SelectionFont.Name, RichTextBox1.SelectionFont.Size, FontStyle.Strikeout)
+        Call RichTextBox1_TextChanged(sender, e)
     End Sub
 
     Private Sub HightligtToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
@@ -556,11 +563,13 @@ Public Class Main
 
     Private Sub ToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem1.Click
         RichTextBox1.SelectionFont = New Font("Consolas", 10, FontStyle.Regular)
+        Call RichTextBox1_TextChanged(sender, e)
     End Sub
 
     Private Sub ToolStripMenuItem3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem3.Click
         RichTextBox1.SelectionBackColor = Color.Yellow
         RichTextBox1.SelectionColor = Color.Black
+        Call RichTextBox1_TextChanged(sender, e)
     End Sub
 
     Private Sub TextStyles_Opening(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles TextStyles.Opening
@@ -759,6 +768,7 @@ Public Class Main
         RichTextBox1.SelectionFont = New Font("Segoe UI", 10, FontStyle.Regular)
         RichTextBox1.SelectionBackColor = Color.White
         RichTextBox1.SelectionColor = Color.Black
+        Call RichTextBox1_TextChanged(sender, e)
     End Sub
 
     Private Sub ToolStripMenuItem15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem10.Click

@@ -47,19 +47,31 @@ Public Class EditorTests
                End Sub)
     End Sub
 
+    Private Shared Function Reopen() As OhMemo.Main
+        Dim main = UI.StartMain()
+        main.ListNotes.Items(0).Selected = True
+        UI.Pump()
+        main.RichTextBox1.Select(0, 5)
+        Return main
+    End Function
+
     <Fact>
-    Public Sub Reset_SetsTheSelectionBackToPlainText()
+    Public Sub StyleAndReset_AreSavedAtOnce_WithNothingTypedAfterwards()
         UI.Run(Sub()
                    Dim main = OpenNote()
                    Dim box = main.RichTextBox1
                    box.Select(0, 5)
                    main.Heading1ToolStripMenuItem.PerformClick()
                    main.ToolStripMenuItem3.PerformClick()
+                   main = Reopen()
+                   box = main.RichTextBox1
+                   Assert.Equal(24, box.SelectionFont.Size)
+
                    main.ToolStripLabel2.PerformClick()
-                   Assert.Equal(10, box.SelectionFont.Size)
                    Assert.Equal(FontStyle.Regular, box.SelectionFont.Style)
                    Assert.Equal(Color.White.ToArgb(), box.SelectionBackColor.ToArgb())
                    Assert.Equal(Color.Black.ToArgb(), box.SelectionColor.ToArgb())
+                   Assert.Equal(10, Reopen().RichTextBox1.SelectionFont.Size)
                End Sub)
     End Sub
 
