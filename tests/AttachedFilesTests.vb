@@ -49,8 +49,7 @@ Public Class AttachedFilesTests
                    UI.CreateNote(main, "Work")
                    Assert.Empty(Listed(main))
                    Assert.Equal(0, main.AttachedFiles.Items.Count)
-                   main.ListNotes.FindItemWithText("Trip").Selected = True
-                   UI.Pump()
+                   UI.SelectNote(main, "Trip")
                    Assert.Equal({script}, Listed(main))
                End Sub)
     End Sub
@@ -95,8 +94,7 @@ Public Class AttachedFilesTests
                    Assert.Equal({second}, Listed(main))
 
                    main = UI.StartMain()
-                   main.ListNotes.FindItemWithText("Trip").Selected = True
-                   UI.Pump()
+                   UI.SelectNote(main, "Trip")
                    Assert.Equal({second}, Listed(main))
                End Sub)
     End Sub

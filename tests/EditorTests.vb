@@ -49,8 +49,7 @@ Public Class EditorTests
 
     Private Shared Function Reopen() As OhMemo.Main
         Dim main = UI.StartMain()
-        main.ListNotes.Items(0).Selected = True
-        UI.Pump()
+        UI.SelectNote(main, "Styles")
         main.RichTextBox1.Select(0, 5)
         Return main
     End Function

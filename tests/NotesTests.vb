@@ -4,11 +4,6 @@ Public Class NotesTests
         Return Path.Combine(UI.DataDir, title, title & ".memo")
     End Function
 
-    Private Shared Sub SelectNote(ByVal main As OhMemo.Main, ByVal title As String)
-        main.ListNotes.FindItemWithText(title).Selected = True
-        UI.Pump()
-    End Sub
-
     <Fact>
     Public Sub CreateNote_IsListedUnderNormal_Selected_AndSaved()
         UI.Run(Sub()
@@ -53,7 +48,7 @@ Public Class NotesTests
                    Dim main = UI.StartMain()
                    UI.CreateNote(main, "Shopping")
                    UI.CreateNote(main, "Work")
-                   SelectNote(main, "Shopping")
+                   UI.SelectNote(main, "Shopping")
                    main.RichTextBox1.AppendText("Milk")
                    main.RichTextBox1.Select(0, 4)
                    main.BoldToolStripMenuItem.PerformClick()
@@ -61,9 +56,9 @@ Public Class NotesTests
                    main.RichTextBox1.SelectedText = " and bread"
                    Assert.StartsWith("{\rtf", File.ReadAllText(MemoOf("Shopping")))
 
-                   SelectNote(main, "Work")
+                   UI.SelectNote(main, "Work")
                    Assert.Equal("", main.RichTextBox1.Text)
-                   SelectNote(main, "Shopping")
+                   UI.SelectNote(main, "Shopping")
                    ' Mono's RichTextBox reads RTF with a line break at its end.
                    Assert.Equal("Milk and bread", main.RichTextBox1.Text.TrimEnd())
                    main.RichTextBox1.Select(0, 4)
@@ -85,7 +80,7 @@ Public Class NotesTests
                    Assert.Equal("OhMemo (2)", main.Text)
                    Assert.Equal("Shopping", main.ListNotes.Groups(0).Items(0).Text)
                    Assert.Equal("Work", main.ListNotes.Groups(1).Items(0).Text)
-                   SelectNote(main, "Shopping")
+                   UI.SelectNote(main, "Shopping")
                    Assert.Equal("Milk", main.RichTextBox1.Text.TrimEnd())
                End Sub)
     End Sub
@@ -102,7 +97,7 @@ Public Class NotesTests
 
                    main = UI.StartMain()
                    Assert.Same(main.ListNotes.Groups(1), main.ListNotes.Items(0).Group)
-                   SelectNote(main, "Work")
+                   UI.SelectNote(main, "Work")
                    main.PriotyToolStripMenuItem.PerformClick()
                    main = UI.StartMain()
                    Assert.Same(main.ListNotes.Groups(0), main.ListNotes.Items(0).Group)

@@ -127,4 +127,9 @@ Public Module UI
         Raise(main.tNoteTitle.TextBox, "OnKeyDown", New KeyEventArgs(Keys.Enter))
     End Sub
 
+    Public Sub SelectNote(ByVal main As OhMemo.Main, ByVal title As String)
+        main.ListNotes.FindItemWithText(title).Selected = True
+        Pump()
+    End Sub
+
 End Module
