@@ -608,7 +608,7 @@ Public Class Main
 
         If MessageBox.Show("Are you want to delete all notes?", "Delete All Notes", MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) = Windows.Forms.DialogResult.Yes Then
 
-            System.IO.Directory.Delete(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\OhMemo\Data\", True)
+            If System.IO.Directory.Exists(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\OhMemo\Data\") Then System.IO.Directory.Delete(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\OhMemo\Data\", True)
             ListNotes.Items.Clear()
 
             Call Save()
