@@ -44,6 +44,11 @@ Public Class Main
             ListNotes.Items.AddRange(items)
 
             s.Close()
+            ' A list that can't be read is kept aside, so that the next save does not lose its notes.
+            If items Is Nothing Then
+                System.IO.File.Copy(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\OhMemo\Data\CommonList.mem", My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\OhMemo\Data\CommonList.mem.bak", True)
+                MsgBox("The list of notes could not be read. It is kept as CommonList.mem.bak.", MsgBoxStyle.Exclamation, "Error")
+            End If
 
         Else
 

@@ -86,6 +86,21 @@ Public Class NotesTests
     End Sub
 
     <Fact>
+    Public Sub Restart_WithADamagedList_SaysSo_AndKeepsItAside()
+        UI.Run(Sub()
+                   UI.Fresh()
+                   Dim list = Path.Combine(UI.DataDir, "CommonList.mem")
+                   Directory.CreateDirectory(UI.DataDir)
+                   File.WriteAllText(list, "damaged")
+                   UI.Answer(DialogResult.OK)
+                   Dim main = UI.StartMain()
+                   Assert.Equal({"Error"}, UI.Answered)
+                   UI.CreateNote(main, "Shopping")
+                   Assert.Equal("damaged", File.ReadAllText(list & ".bak"))
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub Priority_MovesTheNoteBetweenTheGroups_AndIsKept()
         UI.Run(Sub()
                    UI.Fresh()
