@@ -465,17 +465,19 @@ Public Class Main
 
                 Else
 
+                    AttachedFiles.Items.Clear()
+                    ContextMenuStrip7.Items.Clear()
                     If System.IO.Directory.Exists(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\OhMemo\Data") Then
-                        Dim s As FileStream = New FileStream(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\OhMemo\Data\CommonList.mem", FileMode.Create)
-                        BinFormatter.Serialize(s, New ArrayList(ListNotes.Items))
+                        Dim s As FileStream = New FileStream(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\OhMemo\Data\" & ListNotes.SelectedItems.Item(0).Text & "\" & ListNotes.SelectedItems.Item(0).Text & ".att", FileMode.Create)
+                        BinFormatter.Serialize(s, New ArrayList(AttachedFiles.Items))
                         s.Close()
 
 
                     Else
 
                         System.IO.Directory.CreateDirectory(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\OhMemo\Data")
-                        Dim s As FileStream = New FileStream(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\OhMemo\Data\CommonList.mem", FileMode.Create)
-                        BinFormatter.Serialize(s, New ArrayList(ListNotes.Items))
+                        Dim s As FileStream = New FileStream(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\OhMemo\Data\" & ListNotes.SelectedItems.Item(0).Text & "\" & ListNotes.SelectedItems.Item(0).Text & ".att", FileMode.Create)
+                        BinFormatter.Serialize(s, New ArrayList(AttachedFiles.Items))
                         s.Close()
 
                     End If

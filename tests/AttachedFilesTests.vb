@@ -51,6 +51,14 @@ Public Class AttachedFilesTests
                    Assert.Equal(0, main.AttachedFiles.Items.Count)
                    UI.SelectNote(main, "Trip")
                    Assert.Equal({script}, Listed(main))
+
+                   ' A note whose files are gone starts with none either.
+                   Dim work = Path.Combine(UI.DataDir, "Work", "Work")
+                   File.Delete(work & ".memo")
+                   File.Delete(work & ".att")
+                   UI.SelectNote(main, "Work")
+                   Assert.Empty(Listed(main))
+                   Assert.True(File.Exists(work & ".att"))
                End Sub)
     End Sub
 
