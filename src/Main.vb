@@ -528,37 +528,37 @@ Public Class Main
     End Sub
 
     Private Sub Heading1ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Heading1ToolStripMenuItem.Click
-        RichTextBox1.SelectionFont = New Font(RichTextBox1.SelectionFont.Name, 24, Font.Style)
+        RichTextBox1.SelectionFont = New Font(If(RichTextBox1.SelectionFont, RichTextBox1.Font).Name, 24, If(RichTextBox1.SelectionFont, RichTextBox1.Font).Style)
         Call RichTextBox1_TextChanged(sender, e)
     End Sub
 
     Private Sub ToolStripMenuItem11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem11.Click
-        RichTextBox1.SelectionFont = New Font(RichTextBox1.SelectionFont.Name, 20, Font.Style)
+        RichTextBox1.SelectionFont = New Font(If(RichTextBox1.SelectionFont, RichTextBox1.Font).Name, 20, If(RichTextBox1.SelectionFont, RichTextBox1.Font).Style)
         Call RichTextBox1_TextChanged(sender, e)
     End Sub
 
     Private Sub Heading2ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Heading2ToolStripMenuItem.Click
-        RichTextBox1.SelectionFont = New Font(RichTextBox1.SelectionFont.Name, 16, Font.Style)
+        RichTextBox1.SelectionFont = New Font(If(RichTextBox1.SelectionFont, RichTextBox1.Font).Name, 16, If(RichTextBox1.SelectionFont, RichTextBox1.Font).Style)
         Call RichTextBox1_TextChanged(sender, e)
     End Sub
 
     Private Sub BoldToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BoldToolStripMenuItem.Click
-        RichTextBox1.SelectionFont = New Font(RichTextBox1.SelectionFont.Name, RichTextBox1.SelectionFont.Size, FontStyle.Bold)
+        RichTextBox1.SelectionFont = New Font(If(RichTextBox1.SelectionFont, RichTextBox1.Font).Name, If(RichTextBox1.SelectionFont, RichTextBox1.Font).Size, FontStyle.Bold)
         Call RichTextBox1_TextChanged(sender, e)
     End Sub
 
     Private Sub ItalicToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ItalicToolStripMenuItem.Click
-        RichTextBox1.SelectionFont = New Font(RichTextBox1.SelectionFont.Name, RichTextBox1.SelectionFont.Size, FontStyle.Italic)
+        RichTextBox1.SelectionFont = New Font(If(RichTextBox1.SelectionFont, RichTextBox1.Font).Name, If(RichTextBox1.SelectionFont, RichTextBox1.Font).Size, FontStyle.Italic)
         Call RichTextBox1_TextChanged(sender, e)
     End Sub
 
     Private Sub UnderlineToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UnderlineToolStripMenuItem.Click
-        RichTextBox1.SelectionFont = New Font(RichTextBox1.SelectionFont.Name, RichTextBox1.SelectionFont.Size, FontStyle.Underline)
+        RichTextBox1.SelectionFont = New Font(If(RichTextBox1.SelectionFont, RichTextBox1.Font).Name, If(RichTextBox1.SelectionFont, RichTextBox1.Font).Size, FontStyle.Underline)
         Call RichTextBox1_TextChanged(sender, e)
     End Sub
 
     Private Sub StrikeoutToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StrikeoutToolStripMenuItem.Click
-        RichTextBox1.SelectionFont = New Font(RichTextBox1.SelectionFont.Name, RichTextBox1.SelectionFont.Size, FontStyle.Strikeout)
+        RichTextBox1.SelectionFont = New Font(If(RichTextBox1.SelectionFont, RichTextBox1.Font).Name, If(RichTextBox1.SelectionFont, RichTextBox1.Font).Size, FontStyle.Strikeout)
         Call RichTextBox1_TextChanged(sender, e)
     End Sub
 

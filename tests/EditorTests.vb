@@ -44,6 +44,13 @@ Public Class EditorTests
 
                    box.Select(6, 4)
                    Assert.Equal(10, box.SelectionFont.Size)
+
+                   ' A selection over two fonts.
+                   box.Select(6, 2)
+                   main.ItalicToolStripMenuItem.PerformClick()
+                   box.Select(6, 4)
+                   main.BoldToolStripMenuItem.PerformClick()
+                   Assert.True(box.SelectionFont.Bold)
                End Sub)
     End Sub
 
