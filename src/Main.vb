@@ -779,7 +779,8 @@ Public Class Main
     End Sub
 
     Private Sub ToolStripMenuItem15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem10.Click
-        RichTextBox1.Text = RichTextBox1.Text & Clipboard.GetText
+        RichTextBox1.Select(RichTextBox1.TextLength, 0)
+        RichTextBox1.SelectedText = Clipboard.GetText
         RichTextBox1.SelectionLength = 0
         RichTextBox1.SelectionStart = RichTextBox1.TextLength
         RichTextBox1.Select()
