@@ -15,9 +15,9 @@ Public Class DeleteAttachedFile
 
     Private Sub DeleteAttachedFile_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         Main.AttachedFiles.Items.Clear()
-        Dim strm As New FileStream(fname.Text, FileMode.Open)
-        Main.AttachedFiles.Items.AddRange(BinFormatter.Deserialize(strm).ToArray(GetType(ListViewItem)))
-        strm.Close()
+        Using strm As New FileStream(fname.Text, FileMode.Open)
+            Main.AttachedFiles.Items.AddRange(BinFormatter.Deserialize(strm).ToArray(GetType(ListViewItem)))
+        End Using
 
 
         Main.ContextMenuStrip7.Items.Clear()
