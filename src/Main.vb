@@ -674,7 +674,7 @@ Public Class Main
 
     Private Sub ExitToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExitToolStripMenuItem.Click
 
-        End
+        Me.Close()
 
     End Sub
 
