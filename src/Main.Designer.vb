@@ -63,8 +63,8 @@ Partial Class Main
         Me.TextStylesToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.TextStyles = New System.Windows.Forms.ContextMenuStrip(Me.components)
         Me.Heading1ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
-        Me.ToolStripMenuItem11 = New System.Windows.Forms.ToolStripMenuItem
         Me.Heading2ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.Heading3ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.ToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem
         Me.ToolStripMenuItem3 = New System.Windows.Forms.ToolStripMenuItem
         Me.BoldToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
@@ -413,7 +413,7 @@ Partial Class Main
         'TextStyles
         '
         Me.TextStyles.BackColor = System.Drawing.Color.White
-        Me.TextStyles.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.Heading1ToolStripMenuItem, Me.ToolStripMenuItem11, Me.Heading2ToolStripMenuItem, Me.ToolStripMenuItem1, Me.ToolStripMenuItem3, Me.BoldToolStripMenuItem, Me.ItalicToolStripMenuItem, Me.UnderlineToolStripMenuItem, Me.StrikeoutToolStripMenuItem})
+        Me.TextStyles.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.Heading1ToolStripMenuItem, Me.Heading2ToolStripMenuItem, Me.Heading3ToolStripMenuItem, Me.ToolStripMenuItem1, Me.ToolStripMenuItem3, Me.BoldToolStripMenuItem, Me.ItalicToolStripMenuItem, Me.UnderlineToolStripMenuItem, Me.StrikeoutToolStripMenuItem})
         Me.TextStyles.Name = "TextStyles"
         Me.TextStyles.OwnerItem = Me.ToolStripDropDownButton2
         Me.TextStyles.RenderMode = System.Windows.Forms.ToolStripRenderMode.System
@@ -428,22 +428,22 @@ Partial Class Main
         Me.Heading1ToolStripMenuItem.Size = New System.Drawing.Size(177, 22)
         Me.Heading1ToolStripMenuItem.Text = "Heading 1"
         '
-        'ToolStripMenuItem11
-        '
-        Me.ToolStripMenuItem11.Image = CType(resources.GetObject("ToolStripMenuItem11.Image"), System.Drawing.Image)
-        Me.ToolStripMenuItem11.Name = "ToolStripMenuItem11"
-        Me.ToolStripMenuItem11.ShortcutKeys = CType(((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.Shift) _
-                    Or System.Windows.Forms.Keys.H), System.Windows.Forms.Keys)
-        Me.ToolStripMenuItem11.Size = New System.Drawing.Size(177, 22)
-        Me.ToolStripMenuItem11.Text = "Heading 2"
-        '
         'Heading2ToolStripMenuItem
         '
         Me.Heading2ToolStripMenuItem.Image = CType(resources.GetObject("Heading2ToolStripMenuItem.Image"), System.Drawing.Image)
         Me.Heading2ToolStripMenuItem.Name = "Heading2ToolStripMenuItem"
-        Me.Heading2ToolStripMenuItem.ShortcutKeys = CType((System.Windows.Forms.Keys.Alt Or System.Windows.Forms.Keys.H), System.Windows.Forms.Keys)
+        Me.Heading2ToolStripMenuItem.ShortcutKeys = CType(((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.Shift) _
+                    Or System.Windows.Forms.Keys.H), System.Windows.Forms.Keys)
         Me.Heading2ToolStripMenuItem.Size = New System.Drawing.Size(177, 22)
-        Me.Heading2ToolStripMenuItem.Text = "Heading 3"
+        Me.Heading2ToolStripMenuItem.Text = "Heading 2"
+        '
+        'Heading3ToolStripMenuItem
+        '
+        Me.Heading3ToolStripMenuItem.Image = CType(resources.GetObject("Heading3ToolStripMenuItem.Image"), System.Drawing.Image)
+        Me.Heading3ToolStripMenuItem.Name = "Heading3ToolStripMenuItem"
+        Me.Heading3ToolStripMenuItem.ShortcutKeys = CType((System.Windows.Forms.Keys.Alt Or System.Windows.Forms.Keys.H), System.Windows.Forms.Keys)
+        Me.Heading3ToolStripMenuItem.Size = New System.Drawing.Size(177, 22)
+        Me.Heading3ToolStripMenuItem.Text = "Heading 3"
         '
         'ToolStripMenuItem1
         '
@@ -1003,8 +1003,8 @@ Partial Class Main
     Friend WithEvents RichTextBox1 As System.Windows.Forms.RichTextBox
     Friend WithEvents TextStyles As System.Windows.Forms.ContextMenuStrip
     Friend WithEvents Heading1ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem11 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents Heading2ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Heading3ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents BoldToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ItalicToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents UnderlineToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem

@@ -532,12 +532,12 @@ Public Class Main
         Call RichTextBox1_TextChanged(sender, e)
     End Sub
 
-    Private Sub ToolStripMenuItem11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem11.Click
+    Private Sub Heading2ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Heading2ToolStripMenuItem.Click
         RichTextBox1.SelectionFont = New Font(If(RichTextBox1.SelectionFont, RichTextBox1.Font).Name, 20, If(RichTextBox1.SelectionFont, RichTextBox1.Font).Style)
         Call RichTextBox1_TextChanged(sender, e)
     End Sub
 
-    Private Sub Heading2ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Heading2ToolStripMenuItem.Click
+    Private Sub Heading3ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Heading3ToolStripMenuItem.Click
         RichTextBox1.SelectionFont = New Font(If(RichTextBox1.SelectionFont, RichTextBox1.Font).Name, 16, If(RichTextBox1.SelectionFont, RichTextBox1.Font).Style)
         Call RichTextBox1_TextChanged(sender, e)
     End Sub
@@ -767,7 +767,7 @@ Public Class Main
         RichTextBox1.SelectionFont = New Font(RichTextBox1.SelectionFont.Name, 20, Font.Style)
     End Sub
 
-    Private Sub Heading3ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Heading3ToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         RichTextBox1.SelectionFont = New Font(RichTextBox1.SelectionFont.Name, 16, Font.Style)
     End Sub
 
