@@ -44,7 +44,7 @@ Public Class Basics
     ''' <summary>
     ''' Also raised from Load, saving the same value back; not while InitializeComponent sets the designer default.
     ''' </summary>
-    Private Sub CheckBox1_CheckedChanged_1(sender As System.Object, e As System.EventArgs) Handles CheckBox1.CheckedChanged
+    Private Sub CheckBox1_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles CheckBox1.CheckedChanged
         If Not IsHandleCreated Then Exit Sub
         If CheckBox1.Checked = True Then
             My.Settings.ShowBasics = 0

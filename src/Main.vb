@@ -155,7 +155,7 @@ Public Class Main
 
     End Sub
 
-    Private Sub Form1_Resize(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Resize
+    Private Sub Main_Resize(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Resize
         On Error Resume Next
 
         PictureBox1.Width = Me.Width
@@ -170,7 +170,7 @@ Public Class Main
 
     End Sub
 
-    Private Sub Form1_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+    Private Sub Main_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         SetWindowTheme(ListNotes.Handle, "explorer", Nothing)
         SetWindowTheme(Basics.HelpItems.Handle, "explorer", Nothing)
         ' Mono does not pass a click in the box on to tNoteTitle.Click.
@@ -778,7 +778,7 @@ Public Class Main
         Call RichTextBox1_TextChanged(sender, e)
     End Sub
 
-    Private Sub ToolStripMenuItem15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem10.Click
+    Private Sub ToolStripMenuItem10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem10.Click
         RichTextBox1.Select(RichTextBox1.TextLength, 0)
         RichTextBox1.SelectedText = Clipboard.GetText
         RichTextBox1.SelectionLength = 0
@@ -787,7 +787,7 @@ Public Class Main
     End Sub
 
 
-    Private Sub ToolStripMenuItem16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem17.Click
+    Private Sub ToolStripMenuItem17_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem17.Click
         RichTextBox1.SelectionLength = 0
         RichTextBox1.SelectionStart = RichTextBox1.TextLength
         RichTextBox1.Select()
@@ -895,7 +895,7 @@ Public Class Main
 
 #Region " ContextMenuHelp "
 
-    Private Sub ToolStripMenuItem16_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem16.Click
+    Private Sub ToolStripMenuItem16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem16.Click
 
         Basics.HelpItems.Items(0).Selected = True
         Basics.HelpImage.Image = My.Resources._01

@@ -119,7 +119,7 @@ Public Class UpdatesAndHelpTests
         UI.Run(Sub()
                    UI.Fresh()
                    Dim main = UI.StartMain()
-                   ' As minimizing leaves it (Form1_Resize); Xvfb has no window manager to minimize.
+                   ' As minimizing leaves it (Main_Resize); Xvfb has no window manager to minimize.
                    main.Hide()
                    main.NotifyIcon1.Visible = True
                    UI.Raise(main.NotifyIcon1, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))
