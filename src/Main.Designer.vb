@@ -106,9 +106,9 @@ Partial Class Main
         Me.PictureBox2 = New System.Windows.Forms.PictureBox
         Me.ToolStrip2 = New System.Windows.Forms.ToolStrip
         Me.ToolStripSeparator6 = New System.Windows.Forms.ToolStripSeparator
-        Me.ToolStripLabel2 = New System.Windows.Forms.ToolStripButton
+        Me.ResetToolStripButton = New System.Windows.Forms.ToolStripButton
         Me.ToolStripButton9 = New System.Windows.Forms.ToolStripButton
-        Me.ToolStripDropDownButton1 = New System.Windows.Forms.ToolStripButton
+        Me.AttachNewFileToolStripButton = New System.Windows.Forms.ToolStripButton
         Me.UpdatePanel = New System.Windows.Forms.ToolStrip
         Me.ToolStripLabel1 = New System.Windows.Forms.ToolStripLabel
         Me.ToolStripButton1 = New System.Windows.Forms.ToolStripButton
@@ -777,7 +777,7 @@ Partial Class Main
         Me.ToolStrip2.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
         Me.ToolStrip2.Dock = System.Windows.Forms.DockStyle.None
         Me.ToolStrip2.GripStyle = System.Windows.Forms.ToolStripGripStyle.Hidden
-        Me.ToolStrip2.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripDropDownButton2, Me.ToolStripSeparator6, Me.ToolStripLabel2, Me.ToolStripButton9, Me.ToolStripDropDownButton1, Me.ToolStripDropDownButton3})
+        Me.ToolStrip2.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripDropDownButton2, Me.ToolStripSeparator6, Me.ResetToolStripButton, Me.ToolStripButton9, Me.AttachNewFileToolStripButton, Me.ToolStripDropDownButton3})
         Me.ToolStrip2.Location = New System.Drawing.Point(235, 39)
         Me.ToolStrip2.Name = "ToolStrip2"
         Me.ToolStrip2.RenderMode = System.Windows.Forms.ToolStripRenderMode.System
@@ -791,15 +791,15 @@ Partial Class Main
         Me.ToolStripSeparator6.Name = "ToolStripSeparator6"
         Me.ToolStripSeparator6.Size = New System.Drawing.Size(6, 20)
         '
-        'ToolStripLabel2
+        'ResetToolStripButton
         '
-        Me.ToolStripLabel2.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
-        Me.ToolStripLabel2.Image = CType(resources.GetObject("ToolStripLabel2.Image"), System.Drawing.Image)
-        Me.ToolStripLabel2.ImageTransparentColor = System.Drawing.Color.Magenta
-        Me.ToolStripLabel2.Margin = New System.Windows.Forms.Padding(0, 1, 0, 4)
-        Me.ToolStripLabel2.Name = "ToolStripLabel2"
-        Me.ToolStripLabel2.Size = New System.Drawing.Size(39, 19)
-        Me.ToolStripLabel2.Text = "Reset"
+        Me.ResetToolStripButton.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
+        Me.ResetToolStripButton.Image = CType(resources.GetObject("ResetToolStripButton.Image"), System.Drawing.Image)
+        Me.ResetToolStripButton.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.ResetToolStripButton.Margin = New System.Windows.Forms.Padding(0, 1, 0, 4)
+        Me.ResetToolStripButton.Name = "ResetToolStripButton"
+        Me.ResetToolStripButton.Size = New System.Drawing.Size(39, 19)
+        Me.ResetToolStripButton.Text = "Reset"
         '
         'ToolStripButton9
         '
@@ -813,17 +813,17 @@ Partial Class Main
         Me.ToolStripButton9.Size = New System.Drawing.Size(23, 18)
         Me.ToolStripButton9.Text = "Delete Attached File..."
         '
-        'ToolStripDropDownButton1
+        'AttachNewFileToolStripButton
         '
-        Me.ToolStripDropDownButton1.Alignment = System.Windows.Forms.ToolStripItemAlignment.Right
-        Me.ToolStripDropDownButton1.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
-        Me.ToolStripDropDownButton1.Image = CType(resources.GetObject("ToolStripDropDownButton1.Image"), System.Drawing.Image)
-        Me.ToolStripDropDownButton1.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
-        Me.ToolStripDropDownButton1.ImageTransparentColor = System.Drawing.Color.Magenta
-        Me.ToolStripDropDownButton1.Margin = New System.Windows.Forms.Padding(0, 1, 5, 2)
-        Me.ToolStripDropDownButton1.Name = "ToolStripDropDownButton1"
-        Me.ToolStripDropDownButton1.Size = New System.Drawing.Size(23, 20)
-        Me.ToolStripDropDownButton1.Text = "Attach New File"
+        Me.AttachNewFileToolStripButton.Alignment = System.Windows.Forms.ToolStripItemAlignment.Right
+        Me.AttachNewFileToolStripButton.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.AttachNewFileToolStripButton.Image = CType(resources.GetObject("AttachNewFileToolStripButton.Image"), System.Drawing.Image)
+        Me.AttachNewFileToolStripButton.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
+        Me.AttachNewFileToolStripButton.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.AttachNewFileToolStripButton.Margin = New System.Windows.Forms.Padding(0, 1, 5, 2)
+        Me.AttachNewFileToolStripButton.Name = "AttachNewFileToolStripButton"
+        Me.AttachNewFileToolStripButton.Size = New System.Drawing.Size(23, 20)
+        Me.AttachNewFileToolStripButton.Text = "Attach New File"
         '
         'UpdatePanel
         '
@@ -1036,7 +1036,7 @@ Partial Class Main
     Friend WithEvents OptionUpdates As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStrip2 As System.Windows.Forms.ToolStrip
     Friend WithEvents ToolStripSeparator6 As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents ToolStripLabel2 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ResetToolStripButton As System.Windows.Forms.ToolStripButton
     Friend WithEvents ContextMenuStrip6 As System.Windows.Forms.ContextMenuStrip
     Friend WithEvents ContextMenuStrip7 As System.Windows.Forms.ContextMenuStrip
     Friend WithEvents ToolStripDropDownButton2 As System.Windows.Forms.ToolStripDropDownButton
@@ -1052,7 +1052,7 @@ Partial Class Main
     Friend WithEvents AttachedFiles As System.Windows.Forms.ListView
     Friend WithEvents ColumnHeader4 As System.Windows.Forms.ColumnHeader
     Friend WithEvents AFile As System.Windows.Forms.OpenFileDialog
-    Friend WithEvents ToolStripDropDownButton1 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents AttachNewFileToolStripButton As System.Windows.Forms.ToolStripButton
     Friend WithEvents ToolStripDropDownButton3 As System.Windows.Forms.ToolStripDropDownButton
     Friend WithEvents ToolStripButton9 As System.Windows.Forms.ToolStripButton
     Friend WithEvents ToolStripMenuItem15 As System.Windows.Forms.ToolStripMenuItem

@@ -771,7 +771,7 @@ Public Class Main
         RichTextBox1.SelectionFont = New Font(RichTextBox1.SelectionFont.Name, 16, Font.Style)
     End Sub
 
-    Private Sub ToolStripLabel2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripLabel2.Click
+    Private Sub ResetToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ResetToolStripButton.Click
         RichTextBox1.SelectionFont = New Font("Segoe UI", 10, FontStyle.Regular)
         RichTextBox1.SelectionBackColor = Color.White
         RichTextBox1.SelectionColor = Color.Black
@@ -803,7 +803,7 @@ Public Class Main
 
 #Region " Attached Files "
 
-    Private Sub ToolStripDropDownButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripDropDownButton1.Click
+    Private Sub AttachNewFileToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AttachNewFileToolStripButton.Click
 
         If AFile.ShowDialog = Windows.Forms.DialogResult.OK Then
 

@@ -13,7 +13,7 @@ Public Class AttachedFilesTests
     Private Shared Sub Attach(ByVal main As OhMemo.Main, ByVal file As String)
         main.AFile.FileName = file
         UI.Answer(DialogResult.OK, Sub(dialog) dialog.Controls.OfType(Of Button)().First(Function(b) b.Text = "Open").PerformClick())
-        main.ToolStripDropDownButton1.PerformClick()
+        main.AttachNewFileToolStripButton.PerformClick()
     End Sub
 
     Private Shared Sub ClickListed(ByVal main As OhMemo.Main)

@@ -73,7 +73,7 @@ Public Class EditorTests
                    box = main.RichTextBox1
                    Assert.Equal(24, box.SelectionFont.Size)
 
-                   main.ToolStripLabel2.PerformClick()
+                   main.ResetToolStripButton.PerformClick()
                    Assert.Equal(FontStyle.Regular, box.SelectionFont.Style)
                    Assert.Equal(Color.White.ToArgb(), box.SelectionBackColor.ToArgb())
                    Assert.Equal(Color.Black.ToArgb(), box.SelectionColor.ToArgb())
