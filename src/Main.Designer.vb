@@ -175,7 +175,7 @@ Partial Class Main
         '
         Me.ContextMenuStrip3.BackColor = System.Drawing.Color.White
         Me.ContextMenuStrip3.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripMenuItem2, Me.OptionUpdates, Me.ToolStripMenuItem4, Me.HowToUseOhMemoToolStripMenuItem})
-        Me.ContextMenuStrip3.Name = "ContextMenuStrip1"
+        Me.ContextMenuStrip3.Name = "ContextMenuStrip3"
         Me.ContextMenuStrip3.OwnerItem = Me.CNotes
         Me.ContextMenuStrip3.RenderMode = System.Windows.Forms.ToolStripRenderMode.System
         Me.ContextMenuStrip3.Size = New System.Drawing.Size(207, 76)
@@ -213,7 +213,7 @@ Partial Class Main
         '
         Me.ContextMenuStrip8.BackColor = System.Drawing.Color.White
         Me.ContextMenuStrip8.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripMenuItem16, Me.ToolStripSeparator2, Me.ToolStripMenuItem19, Me.ToolStripMenuItem18, Me.ToolStripMenuItem20})
-        Me.ContextMenuStrip8.Name = "ContextMenuStrip6"
+        Me.ContextMenuStrip8.Name = "ContextMenuStrip8"
         Me.ContextMenuStrip8.OwnerItem = Me.HowToUseOhMemoToolStripMenuItem
         Me.ContextMenuStrip8.RenderMode = System.Windows.Forms.ToolStripRenderMode.System
         Me.ContextMenuStrip8.ShowCheckMargin = True
@@ -287,7 +287,7 @@ Partial Class Main
         '
         Me.ContextMenuStrip4.BackColor = System.Drawing.Color.White
         Me.ContextMenuStrip4.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ViewLarge, Me.ViewCompact, Me.ToolStripMenuItem21, Me.cShowGroups})
-        Me.ContextMenuStrip4.Name = "ContextMenuStrip6"
+        Me.ContextMenuStrip4.Name = "ContextMenuStrip4"
         Me.ContextMenuStrip4.RenderMode = System.Windows.Forms.ToolStripRenderMode.System
         Me.ContextMenuStrip4.ShowCheckMargin = True
         Me.ContextMenuStrip4.ShowImageMargin = False
@@ -398,7 +398,7 @@ Partial Class Main
         '
         Me.ContextMenuStrip2.BackColor = System.Drawing.Color.White
         Me.ContextMenuStrip2.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.TextStylesToolStripMenuItem, Me.ToolStripSeparator5, Me.ToolStripMenuItem5, Me.ToolStripMenuItem6, Me.ToolStripSeparator4, Me.ToolStripMenuItem7, Me.ToolStripMenuItem8, Me.ToolStripMenuItem9, Me.ToolStripSeparator3, Me.ToolStripMenuItem12})
-        Me.ContextMenuStrip2.Name = "ContextMenuStrip1"
+        Me.ContextMenuStrip2.Name = "ContextMenuStrip2"
         Me.ContextMenuStrip2.RenderMode = System.Windows.Forms.ToolStripRenderMode.System
         Me.ContextMenuStrip2.ShowImageMargin = False
         Me.ContextMenuStrip2.Size = New System.Drawing.Size(128, 198)
@@ -689,7 +689,7 @@ Partial Class Main
         'ContextMenuStrip7
         '
         Me.ContextMenuStrip7.BackColor = System.Drawing.Color.White
-        Me.ContextMenuStrip7.Name = "ContextMenuStrip6"
+        Me.ContextMenuStrip7.Name = "ContextMenuStrip7"
         Me.ContextMenuStrip7.OwnerItem = Me.ToolStripDropDownButton3
         Me.ContextMenuStrip7.RenderMode = System.Windows.Forms.ToolStripRenderMode.System
         Me.ContextMenuStrip7.ShowImageMargin = False
