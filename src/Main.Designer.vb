@@ -43,7 +43,7 @@ Partial Class Main
         Me.ToolStripMenuItem18 = New System.Windows.Forms.ToolStripMenuItem
         Me.ToolStripMenuItem20 = New System.Windows.Forms.ToolStripMenuItem
         Me.ContextMenuStrip1 = New System.Windows.Forms.ContextMenuStrip(Me.components)
-        Me.PriotyToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.SetPriorityNormalToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.SetPriorityImportantToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.ToolStripMenuItem13 = New System.Windows.Forms.ToolStripSeparator
         Me.ToolStripMenuItem15 = New System.Windows.Forms.ToolStripMenuItem
@@ -253,16 +253,16 @@ Partial Class Main
         'ContextMenuStrip1
         '
         Me.ContextMenuStrip1.BackColor = System.Drawing.Color.White
-        Me.ContextMenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.PriotyToolStripMenuItem, Me.SetPriorityImportantToolStripMenuItem, Me.ToolStripMenuItem13, Me.ToolStripMenuItem15, Me.ToolStripSeparator1, Me.NDelete})
+        Me.ContextMenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.SetPriorityNormalToolStripMenuItem, Me.SetPriorityImportantToolStripMenuItem, Me.ToolStripMenuItem13, Me.ToolStripMenuItem15, Me.ToolStripSeparator1, Me.NDelete})
         Me.ContextMenuStrip1.Name = "ContextMenuStrip1"
         Me.ContextMenuStrip1.RenderMode = System.Windows.Forms.ToolStripRenderMode.System
         Me.ContextMenuStrip1.Size = New System.Drawing.Size(146, 104)
         '
-        'PriotyToolStripMenuItem
+        'SetPriorityNormalToolStripMenuItem
         '
-        Me.PriotyToolStripMenuItem.Name = "PriotyToolStripMenuItem"
-        Me.PriotyToolStripMenuItem.Size = New System.Drawing.Size(145, 22)
-        Me.PriotyToolStripMenuItem.Text = "Set Normal"
+        Me.SetPriorityNormalToolStripMenuItem.Name = "SetPriorityNormalToolStripMenuItem"
+        Me.SetPriorityNormalToolStripMenuItem.Size = New System.Drawing.Size(145, 22)
+        Me.SetPriorityNormalToolStripMenuItem.Text = "Set Normal"
         '
         'SetPriorityImportantToolStripMenuItem
         '
@@ -1021,7 +1021,7 @@ Partial Class Main
     Friend WithEvents ToolStripMenuItem9 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripSeparator3 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents ToolStripMenuItem12 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents PriotyToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SetPriorityNormalToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents SetPriorityImportantToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripMenuItem13 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents TextStylesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem

@@ -342,13 +342,13 @@ Public Class Main
         On Error Resume Next
         If ListNotes.SelectedItems.Item(0).Text = "" Then
 
-            PriotyToolStripMenuItem.Enabled = False
+            SetPriorityNormalToolStripMenuItem.Enabled = False
             SetPriorityImportantToolStripMenuItem.Enabled = False
             NDelete.Enabled = False
 
         Else
 
-            PriotyToolStripMenuItem.Enabled = True
+            SetPriorityNormalToolStripMenuItem.Enabled = True
             SetPriorityImportantToolStripMenuItem.Enabled = True
             NDelete.Enabled = True
 
@@ -650,7 +650,7 @@ Public Class Main
 
     End Sub
 
-    Private Sub PriotyToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PriotyToolStripMenuItem.Click
+    Private Sub SetPriorityNormalToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SetPriorityNormalToolStripMenuItem.Click
         On Error Resume Next
         ListNotes.SelectedItems.Item(0).Group = ListNotes.Groups.Item(0)
         ListNotes.SelectedItems.Item(0).ImageKey = 0

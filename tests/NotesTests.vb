@@ -113,7 +113,7 @@ Public Class NotesTests
                    main = UI.StartMain()
                    Assert.Same(main.ListNotes.Groups(1), main.ListNotes.Items(0).Group)
                    UI.SelectNote(main, "Work")
-                   main.PriotyToolStripMenuItem.PerformClick()
+                   main.SetPriorityNormalToolStripMenuItem.PerformClick()
                    main = UI.StartMain()
                    Assert.Same(main.ListNotes.Groups(0), main.ListNotes.Items(0).Group)
                    Assert.Equal("0", main.ListNotes.Items(0).ImageKey)
