@@ -115,10 +115,9 @@ Public Class Main
 
             For Each Item As System.Xml.XmlNode In Updates
                 Dim dChanges = Item.SelectSingleNode("changes").InnerText
-                Dim dVerNumber = Item.SelectSingleNode("vernumber").InnerText
                 Dim dOutDate = Item.SelectSingleNode("outdate").InnerText
 
-                LastVersion = dVerNumber
+                LastVersion = Item.SelectSingleNode("vernumber").InnerText
 
                 If LastVersion = About.Ver.Text Then
                     'No update avaible'
@@ -313,8 +312,7 @@ Public Class Main
 
                     tNoteTitle.Text = ""
 
-                    Dim Finder As ListViewItem = ListNotes.FindItemWithText(LastItem)
-                    Finder.Selected = True
+                    ListNotes.FindItemWithText(LastItem).Selected = True
 
                     RichTextBox1.Select()
                     Call TextFocusLose()
