@@ -300,13 +300,13 @@ Public Class Main
 
                 Else
 
-                    Dim outlookItem As New ListViewItem(tNoteTitle.Text, 0)
-                    Dim outlookDate As New ListViewItem.ListViewSubItem(outlookItem, "on " & System.DateTime.Now)
-                    outlookItem.Group = ListNotes.Groups.Item(0)
-                    outlookItem.UseItemStyleForSubItems = False
-                    outlookItem.SubItems.Add(outlookDate)
-                    outlookDate.Font = New Font("Segoe UI", 9)
-                    ListNotes.Items.Add(outlookItem)
+                    Dim NoteItem As New ListViewItem(tNoteTitle.Text, 0)
+                    Dim NoteDate As New ListViewItem.ListViewSubItem(NoteItem, "on " & System.DateTime.Now)
+                    NoteItem.Group = ListNotes.Groups.Item(0)
+                    NoteItem.UseItemStyleForSubItems = False
+                    NoteItem.SubItems.Add(NoteDate)
+                    NoteDate.Font = New Font("Segoe UI", 9)
+                    ListNotes.Items.Add(NoteItem)
 
                     TempRTF.SaveFile(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\OhMemo\Data\" & LastItem & "\" & LastItem & ".memo")
 
