@@ -1,5 +1,5 @@
 ' Test helpers: one UI thread for every test, as the program has one; starting the main window
-' as the program does; answering the dialogs and message boxes that a job opens.
+' as the program does; answering the dialogs and message boxes that it opens.
 
 Public Module UI
 
