@@ -162,7 +162,7 @@ Public Class Main
         RichTextBox1.Width = Me.Width - 260
         ToolStrip2.Width = Me.Width - 251
 
-        If Me.WindowState = FormWindowState.Minimized Then
+        If Me.WindowState = FormWindowState.Minimized And Not NotifyIcon1.Visible Then
             NotifyIcon1.Visible = True
             Me.Visible = False
         End If
