@@ -100,6 +100,15 @@ Public Module UI
         Next
     End Sub
 
+    ''' <summary>Pumps until done holds, for at most five seconds: the window manager answers in its own time.</summary>
+    Public Sub PumpUntil(ByVal done As Func(Of Boolean))
+        Dim limit = Date.Now.AddSeconds(5)
+        Do Until done() OrElse Date.Now > limit
+            Thread.Sleep(50)
+            Pump()
+        Loop
+    End Sub
+
     ''' <summary>Raises an event the way its control does, through its protected On... method.</summary>
     Public Sub Raise(ByVal target As Object, ByVal onMethod As String, ByVal args As EventArgs)
         Dim t = target.GetType()

@@ -119,18 +119,25 @@ Public Class UpdatesAndHelpTests
         UI.Run(Sub()
                    UI.Fresh()
                    Dim main = UI.StartMain()
-                   ' As minimizing leaves it (Main_Resize); Xvfb has no window manager to minimize.
-                   main.Hide()
-                   main.NotifyIcon1.Visible = True
+                   ' Minimizing hides the window and shows the icon (Main_Resize); test.sh runs a window manager to minimize.
+                   Dim minimize = Sub()
+                                      main.WindowState = FormWindowState.Minimized
+                                      UI.PumpUntil(Function() Not main.Visible)
+                                      Assert.True(main.NotifyIcon1.Visible)
+                                  End Sub
+                   Dim assertRestored = Sub()
+                                            UI.PumpUntil(Function() main.WindowState <> FormWindowState.Minimized)
+                                            Assert.True(main.Visible)
+                                            Assert.Equal(FormWindowState.Normal, main.WindowState)
+                                            Assert.False(main.NotifyIcon1.Visible)
+                                        End Sub
+                   minimize()
                    UI.Raise(main.NotifyIcon1, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))
-                   Assert.True(main.Visible)
-                   Assert.False(main.NotifyIcon1.Visible)
+                   assertRestored()
 
-                   main.Hide()
-                   main.NotifyIcon1.Visible = True
+                   minimize()
                    main.OpenOhMemoToolStripMenuItem.PerformClick()
-                   Assert.True(main.Visible)
-                   Assert.False(main.NotifyIcon1.Visible)
+                   assertRestored()
                End Sub)
     End Sub
 
