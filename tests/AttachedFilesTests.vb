@@ -40,10 +40,7 @@ Public Class AttachedFilesTests
                    Assert.True(File.Exists(Path.Combine(UI.DataDir, "Trip", "Trip.att")))
 
                    ClickListed(main)
-                   For i = 1 To 50
-                       If File.Exists(marker) Then Exit For
-                       Threading.Thread.Sleep(100)
-                   Next
+                   UI.PumpUntil(Function() File.Exists(marker))
                    Assert.True(File.Exists(marker))
 
                    UI.CreateNote(main, "Work")
